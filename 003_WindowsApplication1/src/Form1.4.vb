@@ -1,0 +1,36 @@
+Imports TIFFVIEWERLib
+Imports TIFFPROCESSORLib
+Imports PICTUREVIEWERPROLib
+
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+#Region " Windows Form Designer generated code "
+
+    Friend WithEvents cboBackStyle As System.Windows.Forms.ComboBox
+#End Region
+
+
+    Private Sub cboBackStyle_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        ' The list's item order must match the BackStyle values; with nothing selected the index
+        ' is -1, which the cast passes through unchanged.
+        PictureViewerPro1.BackStyle = CType(cboBackStyle.SelectedIndex, PICTUREVIEWERPROLib.BackStyle)
+
+    End Sub
+
+    Private Sub txtBorderWidth_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtBorderWidth.Validated
+
+        ' CDbl parses with the current culture and throws on empty or non-numeric text.
+        PictureViewerPro1.BorderWidth = CDbl(txtBorderWidth.Text)
+
+    End Sub
+
+    Private Sub PictureViewerPro1_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureViewerPro1.Enter
+
+    End Sub
+
+    Private Sub GroupBox1_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+End Class

@@ -1,0 +1,85 @@
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Each WithEvents field rewires its Handles-bound handlers whenever it is reassigned.
+    ''' Replacing a control instance keeps its event handlers, while setting a field to Nothing
+    ''' quietly detaches them. Friend makes these controls reachable from the whole assembly, not
+    ''' only from this form.
+    ''' </summary>
+    Friend WithEvents cmdZoomOut As System.Windows.Forms.Button
+    Friend WithEvents cmdZoomToFit As System.Windows.Forms.Button
+    Friend WithEvents cmdZoomByWidth As System.Windows.Forms.Button
+    Friend WithEvents cmdZoomByHeight As System.Windows.Forms.Button
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtAngle As System.Windows.Forms.TextBox
+    Friend WithEvents cmdRotate90 As System.Windows.Forms.Button
+    Friend WithEvents cmdRotate180 As System.Windows.Forms.Button
+    Friend WithEvents cmdRotate270 As System.Windows.Forms.Button
+    Friend WithEvents cmdHFlip As System.Windows.Forms.Button
+    Friend WithEvents cmdVFlip As System.Windows.Forms.Button
+    Friend WithEvents cmdRotateByAngle As System.Windows.Forms.Button
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents txtWidth As System.Windows.Forms.TextBox
+    Friend WithEvents txtHeight As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
+    Friend WithEvents cboAlign As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox16 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents txtMousePosX As System.Windows.Forms.TextBox
+    Friend WithEvents txtMousePosY As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox17 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtHResolution As System.Windows.Forms.TextBox
+    Friend WithEvents txtVResolution As System.Windows.Forms.TextBox
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox18 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents txtG As System.Windows.Forms.TextBox
+    Friend WithEvents txtR As System.Windows.Forms.TextBox
+    Friend WithEvents txtPixelColor As System.Windows.Forms.TextBox
+    Friend WithEvents txtB As System.Windows.Forms.TextBox
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents cmdUndo As System.Windows.Forms.Button
+    ''' <summary>
+    ''' The dialogs follow the same WithEvents rule, so any handler bound to them with Handles moves
+    ''' to whatever instance the field holds.
+    ''' </summary>
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
+    Friend WithEvents chkSelectionMode As System.Windows.Forms.CheckBox
+    Friend WithEvents chkMovementMode As System.Windows.Forms.CheckBox
+    Friend WithEvents cmdOriginal As System.Windows.Forms.Button
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents txtDrawText As System.Windows.Forms.TextBox
+    Friend WithEvents txtDrawText2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox20 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents txtDrawImage As System.Windows.Forms.TextBox
+    Friend WithEvents cmdBrowseImage As System.Windows.Forms.Button
+    Friend WithEvents cmdDrawImage As System.Windows.Forms.Button
+    Friend WithEvents cmdDrawTransparencyImage As System.Windows.Forms.Button
+    ''' <summary>
+    ''' The ActiveX viewer is reached through its interop wrapper type. Because the field is
+    ''' WithEvents, assigning a different instance unhooks every Handles-bound handler from the old
+    ''' control and hooks it to the new one.
+    ''' </summary>
+    Friend WithEvents PictureViewerPro1 As AxPICTUREVIEWERPROLib.AxPictureViewerPro
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents chkShowBorder As System.Windows.Forms.CheckBox
+    Friend WithEvents cmdBorderColor As System.Windows.Forms.Button
+    Friend WithEvents txtBorderWidth As System.Windows.Forms.TextBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents cmdBackColor As System.Windows.Forms.Button
+End Class
