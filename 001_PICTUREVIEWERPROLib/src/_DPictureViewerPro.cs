@@ -773,5 +773,63 @@ namespace PICTUREVIEWERPROLib
         /// </summary>
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall, MethodCodeType = MethodCodeType.Runtime), DispId(-552)]
         void AboutBox();
+
+        /// <summary>
+        /// The properties keep the DispIds that AxPictureViewerPro carries: the stock ones below zero
+        /// (Appearance, BackColor, Enabled, ForeColor) and the control's own from 1 to 22. Colors are
+        /// OLE_COLOR values, which the wrapper converts to and from System.Drawing.Color.
+        /// </summary>
+        [DispId(-520)]
+        Appearance Appearance { get; set; }
+        [DispId(-501)]
+        [ComAliasName("stdole.OLE_COLOR")] uint BackColor { get; set; }
+        [DispId(-514)]
+        bool Enabled { get; set; }
+        [DispId(-513)]
+        [ComAliasName("stdole.OLE_COLOR")] uint ForeColor { get; set; }
+        [DispId(1)]
+        ImageAlign Align { get; set; }
+        [DispId(2)]
+        BackStyle BackStyle { get; set; }
+        [DispId(3)]
+        double BorderWidth { get; set; }
+        [DispId(4)]
+        [ComAliasName("stdole.OLE_COLOR")] uint BorderColor { get; set; }
+        [DispId(5)]
+        bool ShowBorder { get; set; }
+        [DispId(6)]
+        double ZoomValue { get; set; }
+        [DispId(7)]
+        int JpgQuality { get; set; }
+        [DispId(8)]
+        string TextFont { get; set; }
+        [DispId(9)]
+        bool TextBold { get; set; }
+        [DispId(10)]
+        [ComAliasName("stdole.OLE_COLOR")] uint TextColor { get; set; }
+        [DispId(11)]
+        bool TextItalic { get; set; }
+        [DispId(12)]
+        short TextSize { get; set; }
+        [DispId(13)]
+        string LicenseKey { get; set; }
+        [DispId(14)]
+        TiffCompression TiffCompression { get; set; }
+        [DispId(15)]
+        bool SelectionMode { get; set; }
+        [DispId(16)]
+        bool MovementMode { get; set; }
+        [DispId(17)]
+        short VFPAlign { get; set; }
+        [DispId(18)]
+        bool ScrollBarMode { get; set; }
+        [DispId(19)]
+        string FileName { get; set; }
+        [DispId(20)]
+        bool SumbitUndo { get; set; }
+        [DispId(21)]
+        int CenterValueX { get; set; }
+        [DispId(22)]
+        int CenterValueY { get; set; }
     }
 }

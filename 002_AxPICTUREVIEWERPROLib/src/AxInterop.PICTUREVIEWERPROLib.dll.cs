@@ -9,7 +9,7 @@ namespace AxPICTUREVIEWERPROLib {
     /// </summary>
     [DesignTimeVisible(true)]
     [System.Windows.Forms.AxHost.Clsid("{845bdc98-34e7-48b2-9f33-d0179a6b9f14}")]
-    public class AxPictureViewerPro : System.Windows.Forms.AxHost {
+    public class AxPictureViewerPro : ActiveXStandIn.AxHost {
         /// <summary>
         /// Null until AttachInterfaces succeeds. Every wrapper member checks it through EnsureOcx
         /// before use.

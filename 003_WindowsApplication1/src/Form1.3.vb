@@ -46,7 +46,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim nIndex As Integer
 
         ' These texts are also the Case labels in cmdSave_Click, so any change must be made in
@@ -161,7 +161,7 @@ Partial Public Class Form1
         PictureViewerPro1.ShowBorder = chkShowBorder.Checked
     End Sub
 
-    Private Sub cmdBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBrowse.Click
         OpenFileDialog1.Filter = "All Picture Types|*.bmp;*.dib;*.gif;*.png;*.jpg;*.jpe;*.jpeg;*.tif;*.tiff;*.wmf;*.emf|Bitmaps (*.bmp;*.dib)|*.bmp;*.dib|GIF Images (*.gif)|*.gif|PNG Images (*.png)|*.png|" & "JPEG Images (*.jpg;*jpe;*.jpeg)|*.jpg;*.jpe;*.jpeg|TIFF Images(*.tif,*.tiff)|*.tif;*.tiff|Metafiles (*.wmf;*emf)|*.wmf;*emf|All Files (*.*)|*.*"
         If (OpenFileDialog1.ShowDialog() = DialogResult.OK) Then
             ' A cancelled dialog never reaches this check, so it only guards an OK result with no
@@ -187,7 +187,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub cmdZoomIn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdZoomIn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdZoomIn.Click
         ' The zoom steps are not inverses of each other. Zooming in then out gives 1.25 × 0.75 =
         ' 0.9375, not 1.
         PictureViewerPro1.ZoomValue = 1.25
@@ -265,7 +265,7 @@ Partial Public Class Form1
         PictureViewerPro1.PasteFromClipboard()
     End Sub
 
-    Private Sub cboFormat_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboFormat_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboFormat.SelectedIndexChanged
         SetOutFileName()
     End Sub
 
@@ -277,7 +277,7 @@ Partial Public Class Form1
         txtCurHeight.Text = PictureViewerPro1.GetCurrentImageHeight()
     End Sub
 
-    Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
         Dim LimitPos As Integer
         Dim OutFileName As String
         Dim saveformat As String
@@ -307,19 +307,19 @@ Partial Public Class Form1
                 ' Each option is checked in turn, so if several were checked the last one would
                 ' win. If none is checked, TiffCompression keeps whatever value it already had.
                 If (Option1.Checked = True) Then
-                    PictureViewerPro1.TiffCompression = TiffCompression.tiffcompNone
+                    PictureViewerPro1.TiffCompression = TiffCompression.CompressionLZW
                 End If
                 If (Option2.Checked = True) Then
-                    PictureViewerPro1.TiffCompression = TiffCompression.tiffcompCCITT3
+                    PictureViewerPro1.TiffCompression = TiffCompression.CompressionCCITT3
                 End If
                 If (Option3.Checked = True) Then
-                    PictureViewerPro1.TiffCompression = TiffCompression.tiffcompLZW
+                    PictureViewerPro1.TiffCompression = TiffCompression.CompressionCCITT4
                 End If
                 If (Option4.Checked = True) Then
-                    PictureViewerPro1.TiffCompression = TiffCompression.tiffcompPackBits
+                    PictureViewerPro1.TiffCompression = TiffCompression.CompressionRle
                 End If
                 If (Option5.Checked = True) Then
-                    PictureViewerPro1.TiffCompression = TiffCompression.tiffcompCCITT4
+                    PictureViewerPro1.TiffCompression = TiffCompression.CompressionNone
                 End If
                 PictureViewerPro1.SaveAsTif(OutFileName)
             Case "WMF"
@@ -402,20 +402,20 @@ Partial Public Class Form1
         txtB.Text = PictureViewerPro1.GetPixelBlue(txtMousePosX.Text, txtMousePosY.Text)
     End Sub
 
-    Private Sub cmdFitToWindow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdFitToWindow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFitToWindow.Click
         PictureViewerPro1.FitToWindow()
         txtCurWidth.Text = PictureViewerPro1.GetCurrentImageWidth()
         txtCurHeight.Text = PictureViewerPro1.GetCurrentImageHeight()
     End Sub
 
-    Private Sub cmdResize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdResize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdResize.Click
         ' txtCurWidth and txtCurHeight serve both as display and as input. After a zoom they hold
         ' the zoomed size, so Resize uses those numbers unless they are edited.
         PictureViewerPro1.VFPResize(txtCurWidth.Text, txtCurHeight.Text)
         CheckUndo()
     End Sub
 
-    Private Sub cmdCrop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdCrop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCrop.Click
         PictureViewerPro1.Crop(txtCropLeft.Text, txtCropTop.Text, txtCropWidth.Text, txtCropHeight.Text)
         CheckUndo()
         ' Cropping changes the image size, so the displayed size is read back afterwards.
@@ -443,7 +443,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub cmdForeColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdForeColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdForeColor.Click
         If ColorDialog1.ShowDialog() = DialogResult.OK Then
             PictureViewerPro1.ForeColor = ColorDialog1.Color()
         End If
@@ -463,13 +463,13 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub cmdTextColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdTextColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTextColor.Click
         If ColorDialog1.ShowDialog() = DialogResult.OK Then
             PictureViewerPro1.TextColor = ColorDialog1.Color()
         End If
     End Sub
 
-    Private Sub cmdDrawText_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdDrawText_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDrawText.Click
         ' Font, size, bold and italic are assigned before drawing so they apply to the text drawn
         ' below.
         PictureViewerPro1.TextFont = cboFont.Text
@@ -496,24 +496,24 @@ Partial Public Class Form1
         CheckUndo()
     End Sub
 
-    Private Sub cmdPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrint.Click
         PictureViewerPro1.PrintImage()
     End Sub
 
-    Private Sub cmdDefaultPrinter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdDefaultPrinter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDefaultPrinter.Click
         PictureViewerPro1.PrintToDefaultPrinter()
     End Sub
 
-    Private Sub cmdPrintBySize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdPrintBySize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrintBySize.Click
         ' The print size is fixed at 200 by 200 for every by-size print button.
         PictureViewerPro1.PrintImageBySize(200, 200)
     End Sub
 
-    Private Sub cmdDefaultPrinterBySize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdDefaultPrinterBySize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDefaultPrinterBySize.Click
         PictureViewerPro1.PrintToDefaultPrinterBySize(200, 200)
     End Sub
 
-    Private Sub cmdSelectPrinter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdSelectPrinter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSelectPrinter.Click
         Dim printername As String
         printername = txtPrinterName.Text
         ' An empty printer name sends nothing. The server name is passed as typed, even when it is
@@ -524,7 +524,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub cmdSelectPrinterBySize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdSelectPrinterBySize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSelectPrinterBySize.Click
         Dim printername As String
         printername = txtPrinterName.Text
         ' The same printer name rule applies as in cmdSelectPrinter_Click, with the fixed 200 by

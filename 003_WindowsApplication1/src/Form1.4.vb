@@ -11,7 +11,7 @@ Partial Public Class Form1
 #End Region
 
 
-    Private Sub cboBackStyle_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboBackStyle_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboBackStyle.SelectedIndexChanged
 
         ' The list's item order must match the BackStyle values; with nothing selected the index
         ' is -1, which the cast passes through unchanged.
@@ -30,7 +30,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub GroupBox1_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GroupBox1_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBox1.Enter
 
     End Sub
 End Class
