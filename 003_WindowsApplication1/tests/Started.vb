@@ -1,3 +1,5 @@
+Imports System.Reflection
+
 ''' <summary>
 ''' Starts Form1 as the program does: created, shown (which runs Form1_Load) and its messages
 ''' handled; disposed at the end of each test.
@@ -19,6 +21,51 @@ Public MustInherit Class Started
     Protected Shared Function StartPicture() As Bitmap
         Return New Bitmap(Path.Combine(Application.StartupPath, "cat.jpg"))
     End Function
+
+    ''' <summary>
+    ''' The control inside the viewer's host, where the mouse acts.
+    ''' </summary>
+    Protected ReadOnly Property View As Control
+        Get
+            Return Form.PictureViewerPro1.Controls(0)
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' What the viewer shows, as drawn on the screen.
+    ''' </summary>
+    Protected Function Shown() As Bitmap
+        Application.DoEvents()
+        Dim shot As New Bitmap(View.Width, View.Height)
+        View.DrawToBitmap(shot, New Rectangle(0, 0, View.Width, View.Height))
+        Return shot
+    End Function
+
+    ''' <summary>
+    ''' A mouse event on the viewer, as the window system would raise it ("Down", "Move", "Up").
+    ''' </summary>
+    Protected Sub Mouse(ByVal kind As String, ByVal button As MouseButtons, ByVal x As Integer, ByVal y As Integer)
+        GetType(Control).GetMethod("OnMouse" & kind, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(View, New Object() {New MouseEventArgs(button, 1, x, y, 0)})
+    End Sub
+
+    ''' <summary>
+    ''' Answers the next modal dialog that opens: answer gets the dialog's form, then it closes
+    ''' with the result given.
+    ''' </summary>
+    Protected Sub AnswerDialog(ByVal result As DialogResult, Optional ByVal answer As Action(Of Form) = Nothing)
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each open As Form In Application.OpenForms
+                                       If open IsNot Form AndAlso open.Visible AndAlso open.Modal Then
+                                           timer.Stop()
+                                           If answer IsNot Nothing Then answer(open)
+                                           open.DialogResult = result
+                                           Exit For
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+    End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Form.Dispose()
