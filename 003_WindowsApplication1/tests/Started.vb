@@ -67,6 +67,15 @@ Public MustInherit Class Started
         timer.Start()
     End Sub
 
+    ''' <summary>
+    ''' Types a file's path into an open file dialog's "File name:" box and presses Open.
+    ''' </summary>
+    Protected Shared Sub ChooseFile(ByVal dialog As Form, ByVal file As String)
+        Dim name As ComboBox = dialog.Controls.OfType(Of ComboBox)().Last(Function(box) box.GetType() Is GetType(ComboBox))
+        name.Text = file
+        CType(dialog.AcceptButton, Button).PerformClick()
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Form.Dispose()
     End Sub

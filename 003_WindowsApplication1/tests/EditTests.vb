@@ -1,0 +1,125 @@
+Public Class EditTests
+    Inherits Started
+
+    Private ReadOnly Property Viewer As AxPICTUREVIEWERPROLib.AxPictureViewerPro
+        Get
+            Return Form.PictureViewerPro1
+        End Get
+    End Property
+
+    <Fact>
+    Public Sub ZoomInThenOutShowsFifteenSixteenths()
+        Form.cmdZoomIn.PerformClick()
+        Assert.Equal("400", Form.txtCurWidth.Text)
+        Form.cmdZoomOut.PerformClick()
+        Assert.Equal("300", Form.txtCurWidth.Text)
+        Assert.Equal("225", Form.txtCurHeight.Text)
+    End Sub
+
+    <Fact>
+    Public Sub FitsSizeTheImageToTheView()
+        Dim width As Double = View.Width / 320
+        Dim height As Double = View.Height / 240
+        Form.cmdZoomToFit.PerformClick()
+        Assert.Equal(CStr(Math.Round(320 * Math.Min(width, height))), Form.txtCurWidth.Text)
+        Assert.Equal(CStr(Math.Round(240 * Math.Min(width, height))), Form.txtCurHeight.Text)
+        Form.cmdZoomByWidth.PerformClick()
+        Assert.Equal(CStr(View.Width), Form.txtCurWidth.Text)
+        Assert.Equal(CStr(Math.Round(240 * width)), Form.txtCurHeight.Text)
+        Form.cmdZoomByHeight.PerformClick()
+        Assert.Equal(CStr(Math.Round(320 * height)), Form.txtCurWidth.Text)
+        Assert.Equal(CStr(View.Height), Form.txtCurHeight.Text)
+        Form.cmdFitToWindow.PerformClick()
+        Assert.Equal(CStr(View.Width), Form.txtCurWidth.Text)
+        Assert.Equal(CStr(View.Height), Form.txtCurHeight.Text)
+    End Sub
+
+    <Fact>
+    Public Sub RotationsAndFlipsTurnThePixels()
+        Dim corner As Integer = Viewer.GetPixelColor(0, 0)
+        Form.cmdRotate90.PerformClick()
+        Assert.Equal(240, Viewer.GetWidth())
+        Assert.Equal(320, Viewer.GetHeight())
+        Assert.Equal(corner, Viewer.GetPixelColor(239, 0))
+        Form.cmdRotate180.PerformClick()
+        Assert.Equal(corner, Viewer.GetPixelColor(0, 319))
+        Form.cmdRotate270.PerformClick()
+        Assert.Equal(corner, Viewer.GetPixelColor(319, 239))
+        Form.cmdHFlip.PerformClick()
+        Assert.Equal(corner, Viewer.GetPixelColor(0, 239))
+        Form.cmdVFlip.PerformClick()
+        Assert.Equal(corner, Viewer.GetPixelColor(0, 0))
+    End Sub
+
+    <Fact>
+    Public Sub RotateByAngleGrowsTheCanvasWithBackColorCorners()
+        Form.txtAngle.Text = "45"
+        Form.cmdRotateByAngle.PerformClick()
+        Assert.Equal(396, Viewer.GetWidth())
+        Assert.Equal(396, Viewer.GetHeight())
+        Assert.Equal(ColorTranslator.ToOle(View.BackColor), Viewer.GetPixelColor(0, 0))
+    End Sub
+
+    <Fact>
+    Public Sub ResizeResamplesToTheCurrentSizeBoxes()
+        Form.cmdZoomIn.PerformClick()
+        Form.txtCurWidth.Text = "100"
+        Form.txtCurHeight.Text = "80"
+        Form.cmdResize.PerformClick()
+        Assert.Equal(100, Viewer.GetWidth())
+        Assert.Equal(80, Viewer.GetHeight())
+        Assert.Equal(100, Viewer.GetCurrentImageWidth())
+    End Sub
+
+    <Fact>
+    Public Sub CropKeepsTheRectangle()
+        Dim inside As Integer = Viewer.GetPixelColor(150, 120)
+        Form.txtCropLeft.Text = "100"
+        Form.txtCropTop.Text = "20"
+        Form.cmdCrop.PerformClick()
+        Assert.Equal("200", Form.txtCurWidth.Text)
+        Assert.Equal("200", Form.txtCurHeight.Text)
+        Assert.Equal(inside, Viewer.GetPixelColor(50, 100))
+    End Sub
+
+    <Fact>
+    Public Sub UndoStepsBackOneEditAtATimeAndGreysOutAtTheStart()
+        Form.cmdRotate90.PerformClick()
+        Form.cmdCrop.PerformClick()
+        Assert.True(Form.cmdUndo.Enabled)
+        Form.cmdUndo.PerformClick()
+        Assert.Equal(240, Viewer.GetWidth())
+        Assert.Equal(320, Viewer.GetHeight())
+        Assert.True(Form.cmdUndo.Enabled)
+        Form.cmdUndo.PerformClick()
+        Assert.Equal(320, Viewer.GetWidth())
+        Assert.False(Form.cmdUndo.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub BackToOriginalReloadsTheFile()
+        Form.cmdCrop.PerformClick()
+        Form.cmdZoomIn.PerformClick()
+        Form.cmdOriginal.PerformClick()
+        Assert.Equal("320", Form.txtWidth.Text)
+        Assert.Equal("320", Form.txtCurWidth.Text)
+        Assert.Equal(0, Viewer.GetUndo())
+    End Sub
+
+    <Fact>
+    Public Sub BrowseOpensAnotherPicture()
+        Dim other As String = Path.Combine(Path.GetTempPath(), "browsed.png")
+        Using picture As New Bitmap(50, 40)
+            picture.Save(other, Imaging.ImageFormat.Png)
+        End Using
+        AnswerDialog(DialogResult.OK, Sub(dialog) ChooseFile(dialog, other))
+        Form.cmdBrowse.PerformClick()
+        Assert.Equal(other, Form.Text1.Text)
+        Assert.Equal(Path.Combine(Path.GetTempPath(), "browsed.bmp"), Form.Text2.Text)
+        Assert.Equal("50", Form.txtWidth.Text)
+        Assert.Equal("40", Form.txtCurHeight.Text)
+        AnswerDialog(DialogResult.Cancel)
+        Form.cmdBrowse.PerformClick()
+        Assert.Equal(other, Form.Text1.Text)
+    End Sub
+End Class
