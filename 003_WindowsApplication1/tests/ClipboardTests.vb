@@ -1,12 +1,6 @@
 Public Class ClipboardTests
     Inherits Started
 
-    Private ReadOnly Property Viewer As AxPICTUREVIEWERPROLib.AxPictureViewerPro
-        Get
-            Return Form.PictureViewerPro1
-        End Get
-    End Property
-
     <Fact>
     Public Sub PasteBringsBackTheCopiedImage()
         Dim corner As Integer = Viewer.GetPixelColor(0, 0)

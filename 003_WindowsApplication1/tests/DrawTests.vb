@@ -1,12 +1,6 @@
 Public Class DrawTests
     Inherits Started
 
-    Private ReadOnly Property Viewer As AxPICTUREVIEWERPROLib.AxPictureViewerPro
-        Get
-            Return Form.PictureViewerPro1
-        End Get
-    End Property
-
     ''' <summary>
     ''' Draws Form1's text in one style on the picture as loaded, and counts the shown pixels of
     ''' each colour asked for.
@@ -15,18 +9,7 @@ Public Class DrawTests
         Form.cmdOriginal.PerformClick()
         Form.cboDrawStyle.SelectedIndex = style
         Form.cmdDrawText.PerformClick()
-        Using shot As Bitmap = Shown()
-            Dim counts(colors.Length - 1) As Integer
-            For y As Integer = 0 To 239
-                For x As Integer = 0 To 319
-                    Dim pixel As Integer = shot.GetPixel(x, y).ToArgb()
-                    For i As Integer = 0 To colors.Length - 1
-                        If pixel = colors(i).ToArgb() Then counts(i) += 1
-                    Next
-                Next
-            Next
-            Return counts
-        End Using
+        Return colors.Select(Function(color) CountShown(color, New Rectangle(0, 0, 320, 240))).ToArray()
     End Function
 
     <Fact>

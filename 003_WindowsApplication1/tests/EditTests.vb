@@ -1,12 +1,6 @@
 Public Class EditTests
     Inherits Started
 
-    Private ReadOnly Property Viewer As AxPICTUREVIEWERPROLib.AxPictureViewerPro
-        Get
-            Return Form.PictureViewerPro1
-        End Get
-    End Property
-
     <Fact>
     Public Sub ZoomInThenOutShowsFifteenSixteenths()
         Form.cmdZoomIn.PerformClick()

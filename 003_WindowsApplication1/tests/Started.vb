@@ -22,6 +22,12 @@ Public MustInherit Class Started
         Return New Bitmap(Path.Combine(Application.StartupPath, "cat.jpg"))
     End Function
 
+    Protected ReadOnly Property Viewer As AxPICTUREVIEWERPROLib.AxPictureViewerPro
+        Get
+            Return Form.PictureViewerPro1
+        End Get
+    End Property
+
     ''' <summary>
     ''' The control inside the viewer's host, where the mouse acts.
     ''' </summary>
@@ -39,6 +45,21 @@ Public MustInherit Class Started
         Dim shot As New Bitmap(View.Width, View.Height)
         View.DrawToBitmap(shot, New Rectangle(0, 0, View.Width, View.Height))
         Return shot
+    End Function
+
+    ''' <summary>
+    ''' How many pixels of the colour given the viewer shows inside the area.
+    ''' </summary>
+    Protected Function CountShown(ByVal color As Color, ByVal area As Rectangle) As Integer
+        Dim count As Integer = 0
+        Using shot As Bitmap = Shown()
+            For y As Integer = area.Top To area.Bottom - 1
+                For x As Integer = area.Left To area.Right - 1
+                    If shot.GetPixel(x, y).ToArgb() = color.ToArgb() Then count += 1
+                Next
+            Next
+        End Using
+        Return count
     End Function
 
     ''' <summary>

@@ -27,16 +27,8 @@ Public Class ViewTests
         AnswerDialog(DialogResult.OK)
         Form.cmdForeColor.PerformClick()
         Form.cboBackStyle.SelectedIndex = 5
-        Using shot As Bitmap = Shown()
-            Dim fore As Integer = 0
-            For y As Integer = 0 To 7
-                For x As Integer = 0 To 7
-                    If shot.GetPixel(x, y).ToArgb() = Color.Blue.ToArgb() Then fore += 1
-                Next
-            Next
-            ' One line across and one down in each 8 x 8 cell of the cross hatch.
-            Assert.Equal(15, fore)
-        End Using
+        ' One line across and one down in each 8 x 8 cell of the cross hatch.
+        Assert.Equal(15, CountShown(Color.Blue, New Rectangle(0, 0, 8, 8)))
     End Sub
 
     <Fact>
@@ -106,16 +98,8 @@ Public Class ViewTests
         Mouse("Down", MouseButtons.Left, 100, 100)
         Mouse("Move", MouseButtons.Left, 300, 200)
         Mouse("Up", MouseButtons.Left, 300, 200)
-        Using shot As Bitmap = Shown()
-            ' The rectangle's dashed top edge, on whole image pixels near the view's y = 100.
-            Dim edge As Integer = 0
-            For y As Integer = 94 To 100
-                For x As Integer = 140 To 160
-                    If shot.GetPixel(x, y).ToArgb() = Color.Black.ToArgb() Then edge += 1
-                Next
-            Next
-            Assert.InRange(edge, 5, 21)
-        End Using
+        ' The rectangle's dashed top edge, on whole image pixels near the view's y = 100.
+        Assert.InRange(CountShown(Color.Black, New Rectangle(140, 94, 21, 7)), 5, 21)
         Mouse("Move", MouseButtons.None, 10, 10)
         Assert.Equal(before, Form.txtMousePosX.Text)
     End Sub
