@@ -11,7 +11,7 @@ namespace ActiveXStandIn {
         private const string PngFormat = "PNG";
 
         public void CopyToClipboard() {
-            Copy(image, new Rectangle(Point.Empty, image.Size));
+            PutOnClipboard(new Rectangle(Point.Empty, image.Size));
         }
 
         /// <summary>
@@ -19,7 +19,7 @@ namespace ActiveXStandIn {
         /// </summary>
         public void CopySelectionToClipboard() {
             if (!selection.IsEmpty) {
-                Copy(image, selection);
+                PutOnClipboard(selection);
             }
         }
 
@@ -39,8 +39,8 @@ namespace ActiveXStandIn {
             }
         }
 
-        private static void Copy(Bitmap source, Rectangle part) {
-            Bitmap copied = source.Clone(part, source.PixelFormat);
+        private void PutOnClipboard(Rectangle part) {
+            Bitmap copied = image.Clone(part, image.PixelFormat);
             MemoryStream png = new MemoryStream();
             copied.Save(png, ImageFormat.Png);
             DataObject data = new DataObject();
