@@ -15,9 +15,7 @@ Public Class DrawTests
     <Fact>
     Public Sub EachStyleDrawsItsTextDifferently()
         Form.cboAlign.SelectedIndex = 2
-        Form.ColorDialog1.Color = Color.Red
-        AnswerDialog(DialogResult.OK)
-        Form.cmdTextColor.PerformClick()
+        PickColor(Form.cmdTextColor, Color.Red)
         Dim fill As Color = Color.FromArgb(0, 128, 255)
         Dim plain As Integer() = DrawStyle(1, Color.Red, fill, Color.White)
         Dim outline As Integer() = DrawStyle(2, Color.Red, fill, Color.White)

@@ -89,6 +89,15 @@ Public MustInherit Class Started
     End Sub
 
     ''' <summary>
+    ''' Presses a colour button and picks the colour given in the colour dialog it opens.
+    ''' </summary>
+    Protected Sub PickColor(ByVal button As Button, ByVal color As Color)
+        Form.ColorDialog1.Color = color
+        AnswerDialog(DialogResult.OK)
+        button.PerformClick()
+    End Sub
+
+    ''' <summary>
     ''' Types a file's path into an open file dialog's "File name:" box and presses Open.
     ''' </summary>
     Protected Shared Sub ChooseFile(ByVal dialog As Form, ByVal file As String)

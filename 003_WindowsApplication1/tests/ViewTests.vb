@@ -13,9 +13,7 @@ Public Class ViewTests
 
     <Fact>
     Public Sub BackColorFillsTheBackground()
-        Form.ColorDialog1.Color = Color.Red
-        AnswerDialog(DialogResult.OK)
-        Form.cmdBackColor.PerformClick()
+        PickColor(Form.cmdBackColor, Color.Red)
         Using shot As Bitmap = Shown()
             Assert.Equal(Color.Red.ToArgb(), shot.GetPixel(2, 2).ToArgb())
         End Using
@@ -23,9 +21,7 @@ Public Class ViewTests
 
     <Fact>
     Public Sub BackStyleCrossDrawsAHatchInTheForeColor()
-        Form.ColorDialog1.Color = Color.Blue
-        AnswerDialog(DialogResult.OK)
-        Form.cmdForeColor.PerformClick()
+        PickColor(Form.cmdForeColor, Color.Blue)
         Form.cboBackStyle.SelectedIndex = 5
         ' One line across and one down in each 8 x 8 cell of the cross hatch.
         Assert.Equal(15, CountShown(Color.Blue, New Rectangle(0, 0, 8, 8)))
@@ -34,9 +30,7 @@ Public Class ViewTests
     <Fact>
     Public Sub BorderIsDrawnRoundTheImageInItsColorAndWidth()
         Form.cboAlign.SelectedIndex = 2
-        Form.ColorDialog1.Color = Color.Lime
-        AnswerDialog(DialogResult.OK)
-        Form.cmdBorderColor.PerformClick()
+        PickColor(Form.cmdBorderColor, Color.Lime)
         Form.txtBorderWidth.Text = "5"
         Form.txtBorderWidth.Focus()
         Form.cboAlign.Focus()
