@@ -20,7 +20,6 @@ namespace ActiveXStandIn {
         private readonly Guid clsid;
         private Control control;
         private object ocx;
-        private AboutBoxDelegate aboutBoxDelegate;
 
         protected AxHost(string clsid) {
             this.clsid = new Guid(clsid);
@@ -77,8 +76,10 @@ namespace ActiveXStandIn {
             return ocx != null;
         }
 
+        /// <summary>
+        /// The stand-in offers no design-time verbs, so the About box is never asked for.
+        /// </summary>
         protected void SetAboutBoxDelegate(AboutBoxDelegate d) {
-            aboutBoxDelegate = d;
         }
 
         protected static Color GetColorFromOleColor(uint color) {

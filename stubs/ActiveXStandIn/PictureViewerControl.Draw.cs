@@ -7,33 +7,20 @@ namespace ActiveXStandIn {
     using System.IO;
 
     public partial class PictureViewerControl {
-        private string textFont = FontFamily.GenericSansSerif.Name;
-        private short textSize = 12;
-        private Color textColor = Color.Black;
+        public string TextFont { get; set; } = FontFamily.GenericSansSerif.Name;
 
-        public string TextFont {
-            get { return textFont; }
-            set { textFont = value; }
-        }
-
-        public short TextSize {
-            get { return textSize; }
-            set { textSize = value; }
-        }
+        public short TextSize { get; set; } = 12;
 
         public bool TextBold { get; set; }
 
         public bool TextItalic { get; set; }
 
-        public Color TextColor {
-            get { return textColor; }
-            set { textColor = value; }
-        }
+        public Color TextColor { get; set; } = Color.Black;
 
         public void DrawText(int x, int y, string text) {
             Draw(g => {
                 using (Font font = TextFontFor())
-                using (Brush brush = new SolidBrush(textColor)) {
+                using (Brush brush = new SolidBrush(TextColor)) {
                     g.DrawString(text, font, brush, x, y);
                 }
             });
@@ -45,7 +32,7 @@ namespace ActiveXStandIn {
         public void DrawOutlineText(int x, int y, string text) {
             Draw(g => {
                 using (GraphicsPath path = TextPath(g, x, y, text))
-                using (Pen pen = new Pen(textColor)) {
+                using (Pen pen = new Pen(TextColor)) {
                     g.DrawPath(pen, path);
                 }
             });
@@ -58,7 +45,7 @@ namespace ActiveXStandIn {
             Draw(g => {
                 using (GraphicsPath path = TextPath(g, x, y, text))
                 using (Brush brush = new SolidBrush(ColorTranslator.FromOle(fillColor)))
-                using (Pen pen = new Pen(textColor, 2)) {
+                using (Pen pen = new Pen(TextColor, 2)) {
                     g.FillPath(brush, path);
                     g.DrawPath(pen, path);
                 }
@@ -71,7 +58,7 @@ namespace ActiveXStandIn {
         public void DrawRotateText(int x, int y, string text, int degree, bool isClockwise) {
             Draw(g => {
                 using (Font font = TextFontFor())
-                using (Brush brush = new SolidBrush(textColor)) {
+                using (Brush brush = new SolidBrush(TextColor)) {
                     g.TranslateTransform(x, y);
                     g.RotateTransform(isClockwise ? degree : -degree);
                     g.DrawString(text, font, brush, 0, 0);
@@ -84,10 +71,10 @@ namespace ActiveXStandIn {
         /// </summary>
         public void DrawShadowText(int x, int y, string text, int shadowColor) {
             Draw(g => {
-                int offset = Math.Max(2, textSize / 10);
+                int offset = Math.Max(2, TextSize / 10);
                 using (Font font = TextFontFor())
                 using (Brush shadow = new SolidBrush(ColorTranslator.FromOle(shadowColor)))
-                using (Brush brush = new SolidBrush(textColor)) {
+                using (Brush brush = new SolidBrush(TextColor)) {
                     g.DrawString(text, font, shadow, x + offset, y + offset);
                     g.DrawString(text, font, brush, x, y);
                 }
@@ -100,7 +87,7 @@ namespace ActiveXStandIn {
         public void DrawWaterMarkText(int x, int y, string text) {
             Draw(g => {
                 using (Font font = TextFontFor())
-                using (Brush brush = new SolidBrush(Color.FromArgb(128, textColor))) {
+                using (Brush brush = new SolidBrush(Color.FromArgb(128, TextColor))) {
                     g.DrawString(text, font, brush, x, y);
                 }
             });
@@ -153,13 +140,13 @@ namespace ActiveXStandIn {
         }
 
         private Font TextFontFor() {
-            return new Font(textFont, textSize, TextStyle(), GraphicsUnit.Point);
+            return new Font(TextFont, TextSize, TextStyle(), GraphicsUnit.Point);
         }
 
         private GraphicsPath TextPath(Graphics g, int x, int y, string text) {
             GraphicsPath path = new GraphicsPath();
-            using (FontFamily family = new FontFamily(textFont)) {
-                path.AddString(text, family, (int)TextStyle(), textSize * g.DpiY / 72, new Point(x, y), StringFormat.GenericDefault);
+            using (FontFamily family = new FontFamily(TextFont)) {
+                path.AddString(text, family, (int)TextStyle(), TextSize * g.DpiY / 72, new Point(x, y), StringFormat.GenericDefault);
             }
             return path;
         }
