@@ -30,19 +30,21 @@ Public Class EditTests
 
     <Fact>
     Public Sub RotationsAndFlipsTurnThePixels()
-        Dim corner As Integer = Viewer.GetPixelColor(0, 0)
+        ' Draw Image puts the logo's red corner at 40,5; each turn moves that pixel.
+        Form.cmdDrawImage.PerformClick()
+        Dim red As Integer = Viewer.GetPixelColor(40, 5)
         Form.cmdRotate90.PerformClick()
         Assert.Equal(240, Viewer.GetWidth())
         Assert.Equal(320, Viewer.GetHeight())
-        Assert.Equal(corner, Viewer.GetPixelColor(239, 0))
+        Assert.Equal(red, Viewer.GetPixelColor(234, 40))
         Form.cmdRotate180.PerformClick()
-        Assert.Equal(corner, Viewer.GetPixelColor(0, 319))
+        Assert.Equal(red, Viewer.GetPixelColor(5, 279))
         Form.cmdRotate270.PerformClick()
-        Assert.Equal(corner, Viewer.GetPixelColor(319, 239))
+        Assert.Equal(red, Viewer.GetPixelColor(279, 234))
         Form.cmdHFlip.PerformClick()
-        Assert.Equal(corner, Viewer.GetPixelColor(0, 239))
+        Assert.Equal(red, Viewer.GetPixelColor(40, 234))
         Form.cmdVFlip.PerformClick()
-        Assert.Equal(corner, Viewer.GetPixelColor(0, 0))
+        Assert.Equal(red, Viewer.GetPixelColor(40, 5))
     End Sub
 
     <Fact>

@@ -63,8 +63,11 @@ namespace ActiveXStandIn {
             Edit(vertically ? RotateFlipType.RotateNoneFlipY : RotateFlipType.RotateNoneFlipX);
         }
 
+        /// <summary>
+        /// Turns a clone: libgdiplus leaves a pure flip of a copy made with new Bitmap(image) undone.
+        /// </summary>
         private void Edit(RotateFlipType type) {
-            Bitmap turned = Copy(image);
+            Bitmap turned = (Bitmap)image.Clone();
             turned.RotateFlip(type);
             Replace(turned);
         }
