@@ -56,6 +56,7 @@ Public Class PrintTests
         Assert.False(Form.PictureViewerPro1.PrintToPrintServer("nohost", "PDF"))
         Form.txtPrinterName.Text = "PDF"
         Form.cmdSelectPrinter.PerformClick()
+        Form.txtServerName.Text = "localhost"
         Form.cmdSelectPrinterBySize.PerformClick()
         Assert.Equal(before + 2, PdfsAfter(before + 2))
     End Sub

@@ -36,8 +36,12 @@ namespace ActiveXStandIn {
             return Print(PrinterOn(printServerName, printerName), new Size(width, height));
         }
 
+        /// <summary>
+        /// A server that names this machine reaches its CUPS queue; another names none CUPS has.
+        /// </summary>
         private static string PrinterOn(string server, string printer) {
-            return server.Length == 0 ? printer : @"\\" + server + @"\" + printer;
+            bool local = server.Length == 0 || server.Equals("localhost", StringComparison.OrdinalIgnoreCase) || server.Equals(Environment.MachineName, StringComparison.OrdinalIgnoreCase);
+            return local ? printer : @"\\" + server + @"\" + printer;
         }
 
         /// <summary>
