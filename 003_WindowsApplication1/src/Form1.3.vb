@@ -35,8 +35,12 @@ Partial Public Class Form1
             Exit Sub
         End If
         LimitPos = LoadFileName.LastIndexOf(".")
+        ' A file name with no extension, even in a folder whose name has a dot, is taken whole.
+        If LimitPos <= LoadFileName.LastIndexOfAny("\/".ToCharArray()) Then
+            LimitPos = Lengh
+        End If
         OutFileName = LoadFileName.Substring(0, LimitPos)
-        ExtName = LoadFileName.Substring(LimitPos + 1)
+        ExtName = LoadFileName.Substring(Math.Min(LimitPos + 1, Lengh))
         ' The comparison ignores case on both sides, so "cat.JPG" and the "JPG" item count as the
         ' same extension.
         If ExtName.ToLower() = cboFormat.Text.ToLower() Then
@@ -249,6 +253,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub cmdRotateByAngle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRotateByAngle.Click
+        If Not IsNumeric(txtAngle.Text) Then
+            Exit Sub
+        End If
         PictureViewerPro1.RotateByAngle(txtAngle.Text)
         CheckUndo()
     End Sub
@@ -297,9 +304,11 @@ Partial Public Class Form1
             Case "GIF"
                 PictureViewerPro1.SaveAsGif(OutFileName)
             Case "JPG"
-                ' The text box value is converted implicitly to the property's type, so it must
-                ' hold a number.
-                PictureViewerPro1.JpgQuality = txtJPGQuality.Text
+                ' The text box value is converted implicitly to the property's type. Text that is
+                ' not a number keeps the quality as it was.
+                If IsNumeric(txtJPGQuality.Text) Then
+                    PictureViewerPro1.JpgQuality = txtJPGQuality.Text
+                End If
                 PictureViewerPro1.SaveAsJpg(OutFileName)
             Case "PNG"
                 PictureViewerPro1.SaveAsPng(OutFileName)
@@ -374,11 +383,17 @@ Partial Public Class Form1
     End Sub
 
     Private Sub cmdDrawImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDrawImage.Click
+        If Not (IsNumeric(txtDrawImagePosX.Text) And IsNumeric(txtDrawImagePosY.Text) And IsNumeric(txtDrawImageWidth.Text) And IsNumeric(txtDrawImageHeight.Text)) Then
+            Exit Sub
+        End If
         PictureViewerPro1.DrawImage(txtDrawImage.Text, txtDrawImagePosX.Text, txtDrawImagePosY.Text, txtDrawImageWidth.Text, txtDrawImageHeight.Text)
         CheckUndo()
     End Sub
 
     Private Sub cmdDrawTransparencyImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDrawTransparencyImage.Click
+        If Not (IsNumeric(txtDrawImagePosX.Text) And IsNumeric(txtDrawImagePosY.Text) And IsNumeric(txtDrawImageWidth.Text) And IsNumeric(txtDrawImageHeight.Text) And IsNumeric(txtALpha.Text)) Then
+            Exit Sub
+        End If
         PictureViewerPro1.DrawTransparencyImage(txtDrawImage.Text, txtDrawImagePosX.Text, txtDrawImagePosY.Text, txtDrawImageWidth.Text, txtDrawImageHeight.Text, RGB(255, 0, 0), txtALpha.Text)
         CheckUndo()
     End Sub
@@ -411,11 +426,17 @@ Partial Public Class Form1
     Private Sub cmdResize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdResize.Click
         ' txtCurWidth and txtCurHeight serve both as display and as input. After a zoom they hold
         ' the zoomed size, so Resize uses those numbers unless they are edited.
+        If Not (IsNumeric(txtCurWidth.Text) And IsNumeric(txtCurHeight.Text)) Then
+            Exit Sub
+        End If
         PictureViewerPro1.VFPResize(txtCurWidth.Text, txtCurHeight.Text)
         CheckUndo()
     End Sub
 
     Private Sub cmdCrop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCrop.Click
+        If Not (IsNumeric(txtCropLeft.Text) And IsNumeric(txtCropTop.Text) And IsNumeric(txtCropWidth.Text) And IsNumeric(txtCropHeight.Text)) Then
+            Exit Sub
+        End If
         PictureViewerPro1.Crop(txtCropLeft.Text, txtCropTop.Text, txtCropWidth.Text, txtCropHeight.Text)
         CheckUndo()
         ' Cropping changes the image size, so the displayed size is read back afterwards.
@@ -470,6 +491,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub cmdDrawText_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDrawText.Click
+        If Not (IsNumeric(txtFontSize.Text) And IsNumeric(txtDrawPosX.Text) And IsNumeric(txtDrawPosY.Text)) Then
+            Exit Sub
+        End If
         ' Font, size, bold and italic are assigned before drawing so they apply to the text drawn
         ' below.
         PictureViewerPro1.TextFont = cboFont.Text
@@ -487,7 +511,9 @@ Partial Public Class Form1
             Case 2
                 PictureViewerPro1.DrawOutlineText(txtDrawPosX.Text, txtDrawPosY.Text, txtDrawText.Text & ChrW(10) & txtDrawText2.Text)
             Case 3
-                PictureViewerPro1.DrawRotateText(txtDrawPosX.Text, txtDrawPosY.Text, txtDrawText.Text & ChrW(10) & txtDrawText2.Text, txtTextAngle.Text, True)
+                If IsNumeric(txtTextAngle.Text) Then
+                    PictureViewerPro1.DrawRotateText(txtDrawPosX.Text, txtDrawPosY.Text, txtDrawText.Text & ChrW(10) & txtDrawText2.Text, txtTextAngle.Text, True)
+                End If
             Case 4
                 PictureViewerPro1.DrawShadowText(txtDrawPosX.Text, txtDrawPosY.Text, txtDrawText.Text & ChrW(10) & txtDrawText2.Text, RGB(255, 255, 255))
             Case 5

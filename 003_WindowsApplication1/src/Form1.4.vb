@@ -21,8 +21,10 @@ Partial Public Class Form1
 
     Private Sub txtBorderWidth_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtBorderWidth.Validated
 
-        ' CDbl parses with the current culture and throws on empty or non-numeric text.
-        PictureViewerPro1.BorderWidth = CDbl(txtBorderWidth.Text)
+        ' CDbl parses with the current culture. Empty or non-numeric text keeps the width as it was.
+        If IsNumeric(txtBorderWidth.Text) Then
+            PictureViewerPro1.BorderWidth = CDbl(txtBorderWidth.Text)
+        End If
 
     End Sub
 

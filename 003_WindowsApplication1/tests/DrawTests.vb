@@ -58,6 +58,20 @@ Public Class DrawTests
     End Sub
 
     <Fact>
+    Public Sub BoxesWithoutANumberDrawNothing()
+        Form.txtFontSize.Text = ""
+        Form.cmdDrawText.PerformClick()
+        Form.txtFontSize.Text = "45"
+        Form.txtTextAngle.Text = ""
+        Form.cboDrawStyle.SelectedIndex = 3
+        Form.cmdDrawText.PerformClick()
+        Form.txtDrawImageWidth.Text = ""
+        Form.cmdDrawImage.PerformClick()
+        Form.cmdDrawTransparencyImage.PerformClick()
+        Assert.Equal(0, Viewer.GetUndo())
+    End Sub
+
+    <Fact>
     Public Sub DrawImagePutsTheLogoInItsRectangleAndUndoTakesItBack()
         Dim before As Integer = Viewer.GetPixelColor(40, 5)
         Form.cmdDrawImage.PerformClick()

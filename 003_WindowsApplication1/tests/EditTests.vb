@@ -79,6 +79,18 @@ Public Class EditTests
     End Sub
 
     <Fact>
+    Public Sub BoxesWithoutANumberEditNothing()
+        Form.txtAngle.Text = ""
+        Form.cmdRotateByAngle.PerformClick()
+        Form.txtCurWidth.Text = ""
+        Form.cmdResize.PerformClick()
+        Form.txtCropLeft.Text = "left"
+        Form.cmdCrop.PerformClick()
+        Assert.Equal(320, Viewer.GetWidth())
+        Assert.Equal(0, Viewer.GetUndo())
+    End Sub
+
+    <Fact>
     Public Sub UndoStepsBackOneEditAtATimeAndGreysOutAtTheStart()
         Form.cmdRotate90.PerformClick()
         Form.cmdCrop.PerformClick()

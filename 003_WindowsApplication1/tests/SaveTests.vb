@@ -52,6 +52,8 @@ Public Class SaveTests
         Form.txtJPGQuality.Text = "10"
         Dim worst As Long = New IO.FileInfo(Save("JPG")).Length
         Assert.True(worst < best \ 2)
+        Form.txtJPGQuality.Text = ""
+        Assert.Equal(worst, New IO.FileInfo(Save("JPG")).Length)
     End Sub
 
     <Fact>

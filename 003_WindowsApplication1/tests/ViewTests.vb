@@ -37,6 +37,11 @@ Public Class ViewTests
         Form.chkShowBorder.Checked = True
         Using shot As Bitmap = Shown(), picture As Bitmap = StartPicture()
             Assert.Equal(Color.Lime.ToArgb(), shot.GetPixel(picture.Width + 1, 50).ToArgb())
+            ' Leaving the box empty keeps the width it had.
+            Form.txtBorderWidth.Text = ""
+            Form.txtBorderWidth.Focus()
+            Form.cboAlign.Focus()
+            Assert.Equal(5.0, Viewer.BorderWidth)
             Form.chkShowBorder.Checked = False
             Using plain As Bitmap = Shown()
                 Assert.Equal(View.BackColor.ToArgb(), plain.GetPixel(picture.Width + 1, 50).ToArgb())
