@@ -1,5 +1,3 @@
-Imports TIFFVIEWERLib
-Imports TIFFPROCESSORLib
 Imports PICTUREVIEWERPROLib
 
 Partial Public Class Form1
