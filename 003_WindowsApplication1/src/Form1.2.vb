@@ -20,15 +20,15 @@ Partial Public Class Form1
         Me.txtJPGQuality = New System.Windows.Forms.TextBox
         Me.cboFormat = New System.Windows.Forms.ComboBox
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
-        Me.Option5 = New System.Windows.Forms.RadioButton
-        Me.Option4 = New System.Windows.Forms.RadioButton
-        Me.Option3 = New System.Windows.Forms.RadioButton
-        Me.Option2 = New System.Windows.Forms.RadioButton
-        Me.Option1 = New System.Windows.Forms.RadioButton
+        Me.optUncompressed = New System.Windows.Forms.RadioButton
+        Me.optRLE = New System.Windows.Forms.RadioButton
+        Me.optCCITT4 = New System.Windows.Forms.RadioButton
+        Me.optCCITT3 = New System.Windows.Forms.RadioButton
+        Me.optLZW = New System.Windows.Forms.RadioButton
         Me.Label2 = New System.Windows.Forms.Label
         Me.Label1 = New System.Windows.Forms.Label
-        Me.Text2 = New System.Windows.Forms.TextBox
-        Me.Text1 = New System.Windows.Forms.TextBox
+        Me.txtOutFileName = New System.Windows.Forms.TextBox
+        Me.txtLoadFileName = New System.Windows.Forms.TextBox
         Me.cmdBrowse = New System.Windows.Forms.Button
         Me.GroupBox4 = New System.Windows.Forms.GroupBox
         Me.cmdFitToWindow = New System.Windows.Forms.Button
@@ -86,9 +86,9 @@ Partial Public Class Form1
         Me.cmdPrintBySize = New System.Windows.Forms.Button
         Me.cmdPrint = New System.Windows.Forms.Button
         Me.GroupBox11 = New System.Windows.Forms.GroupBox
-        Me.Button3 = New System.Windows.Forms.Button
-        Me.Button1 = New System.Windows.Forms.Button
-        Me.Button2 = New System.Windows.Forms.Button
+        Me.cmdPasteFromClipboard = New System.Windows.Forms.Button
+        Me.cmdCopySelectionToClipboard = New System.Windows.Forms.Button
+        Me.cmdCopyToClipboard = New System.Windows.Forms.Button
         Me.GroupBox12 = New System.Windows.Forms.GroupBox
         Me.Label16 = New System.Windows.Forms.Label
         Me.cboBackStyle = New System.Windows.Forms.ComboBox
@@ -127,7 +127,7 @@ Partial Public Class Form1
         Me.GroupBox20 = New System.Windows.Forms.GroupBox
         Me.Label38 = New System.Windows.Forms.Label
         Me.Label34 = New System.Windows.Forms.Label
-        Me.txtALpha = New System.Windows.Forms.TextBox
+        Me.txtAlpha = New System.Windows.Forms.TextBox
         Me.Label33 = New System.Windows.Forms.Label
         Me.Label37 = New System.Windows.Forms.Label
         Me.txtDrawImageHeight = New System.Windows.Forms.TextBox
@@ -189,8 +189,8 @@ Partial Public Class Form1
         Me.GroupBox1.Controls.Add(Me.GroupBox2)
         Me.GroupBox1.Controls.Add(Me.Label2)
         Me.GroupBox1.Controls.Add(Me.Label1)
-        Me.GroupBox1.Controls.Add(Me.Text2)
-        Me.GroupBox1.Controls.Add(Me.Text1)
+        Me.GroupBox1.Controls.Add(Me.txtOutFileName)
+        Me.GroupBox1.Controls.Add(Me.txtLoadFileName)
         Me.GroupBox1.Controls.Add(Me.cmdBrowse)
         Me.GroupBox1.ForeColor = System.Drawing.SystemColors.ActiveCaption
         Me.GroupBox1.Location = New System.Drawing.Point(8, 0)
@@ -251,11 +251,11 @@ Partial Public Class Form1
         '
         'GroupBox2
         '
-        Me.GroupBox2.Controls.Add(Me.Option5)
-        Me.GroupBox2.Controls.Add(Me.Option4)
-        Me.GroupBox2.Controls.Add(Me.Option3)
-        Me.GroupBox2.Controls.Add(Me.Option2)
-        Me.GroupBox2.Controls.Add(Me.Option1)
+        Me.GroupBox2.Controls.Add(Me.optUncompressed)
+        Me.GroupBox2.Controls.Add(Me.optRLE)
+        Me.GroupBox2.Controls.Add(Me.optCCITT4)
+        Me.GroupBox2.Controls.Add(Me.optCCITT3)
+        Me.GroupBox2.Controls.Add(Me.optLZW)
         Me.GroupBox2.ForeColor = System.Drawing.Color.Red
         Me.GroupBox2.Location = New System.Drawing.Point(8, 64)
         Me.GroupBox2.Name = "GroupBox2"
@@ -264,52 +264,52 @@ Partial Public Class Form1
         Me.GroupBox2.TabStop = False
         Me.GroupBox2.Text = "TIFF Compression"
         '
-        'Option5
+        'optUncompressed
         '
-        Me.Option5.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Option5.Location = New System.Drawing.Point(232, 16)
-        Me.Option5.Name = "Option5"
-        Me.Option5.Size = New System.Drawing.Size(104, 16)
-        Me.Option5.TabIndex = 13
-        Me.Option5.Text = "Uncompressed"
+        Me.optUncompressed.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.optUncompressed.Location = New System.Drawing.Point(232, 16)
+        Me.optUncompressed.Name = "optUncompressed"
+        Me.optUncompressed.Size = New System.Drawing.Size(104, 16)
+        Me.optUncompressed.TabIndex = 13
+        Me.optUncompressed.Text = "Uncompressed"
         '
-        'Option4
+        'optRLE
         '
-        Me.Option4.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Option4.Location = New System.Drawing.Point(184, 16)
-        Me.Option4.Name = "Option4"
-        Me.Option4.Size = New System.Drawing.Size(48, 16)
-        Me.Option4.TabIndex = 12
-        Me.Option4.Text = "RLE"
+        Me.optRLE.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.optRLE.Location = New System.Drawing.Point(184, 16)
+        Me.optRLE.Name = "optRLE"
+        Me.optRLE.Size = New System.Drawing.Size(48, 16)
+        Me.optRLE.TabIndex = 12
+        Me.optRLE.Text = "RLE"
         '
-        'Option3
+        'optCCITT4
         '
-        Me.Option3.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Option3.Location = New System.Drawing.Point(120, 16)
-        Me.Option3.Name = "Option3"
-        Me.Option3.Size = New System.Drawing.Size(64, 16)
-        Me.Option3.TabIndex = 11
-        Me.Option3.Text = "CCITT4"
+        Me.optCCITT4.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.optCCITT4.Location = New System.Drawing.Point(120, 16)
+        Me.optCCITT4.Name = "optCCITT4"
+        Me.optCCITT4.Size = New System.Drawing.Size(64, 16)
+        Me.optCCITT4.TabIndex = 11
+        Me.optCCITT4.Text = "CCITT4"
         '
-        'Option2
+        'optCCITT3
         '
-        Me.Option2.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Option2.Location = New System.Drawing.Point(58, 16)
-        Me.Option2.Name = "Option2"
-        Me.Option2.Size = New System.Drawing.Size(62, 16)
-        Me.Option2.TabIndex = 10
-        Me.Option2.Text = "CCITT3"
+        Me.optCCITT3.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.optCCITT3.Location = New System.Drawing.Point(58, 16)
+        Me.optCCITT3.Name = "optCCITT3"
+        Me.optCCITT3.Size = New System.Drawing.Size(62, 16)
+        Me.optCCITT3.TabIndex = 10
+        Me.optCCITT3.Text = "CCITT3"
         '
-        'Option1
+        'optLZW
         '
-        Me.Option1.Checked = True
-        Me.Option1.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Option1.Location = New System.Drawing.Point(8, 16)
-        Me.Option1.Name = "Option1"
-        Me.Option1.Size = New System.Drawing.Size(48, 16)
-        Me.Option1.TabIndex = 9
-        Me.Option1.TabStop = True
-        Me.Option1.Text = "LZW"
+        Me.optLZW.Checked = True
+        Me.optLZW.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.optLZW.Location = New System.Drawing.Point(8, 16)
+        Me.optLZW.Name = "optLZW"
+        Me.optLZW.Size = New System.Drawing.Size(48, 16)
+        Me.optLZW.TabIndex = 9
+        Me.optLZW.TabStop = True
+        Me.optLZW.Text = "LZW"
         '
         'Label2
         '
@@ -331,23 +331,23 @@ Partial Public Class Form1
         Me.Label1.TabIndex = 6
         Me.Label1.Text = "Input:"
         '
-        'Text2
+        'txtOutFileName
         '
-        Me.Text2.Location = New System.Drawing.Point(48, 40)
-        Me.Text2.Name = "Text2"
-        Me.Text2.ReadOnly = True
-        Me.Text2.Size = New System.Drawing.Size(400, 20)
-        Me.Text2.TabIndex = 5
-        Me.Text2.Text = ""
+        Me.txtOutFileName.Location = New System.Drawing.Point(48, 40)
+        Me.txtOutFileName.Name = "txtOutFileName"
+        Me.txtOutFileName.ReadOnly = True
+        Me.txtOutFileName.Size = New System.Drawing.Size(400, 20)
+        Me.txtOutFileName.TabIndex = 5
+        Me.txtOutFileName.Text = ""
         '
-        'Text1
+        'txtLoadFileName
         '
-        Me.Text1.Location = New System.Drawing.Point(48, 16)
-        Me.Text1.Name = "Text1"
-        Me.Text1.ReadOnly = True
-        Me.Text1.Size = New System.Drawing.Size(400, 20)
-        Me.Text1.TabIndex = 4
-        Me.Text1.Text = ""
+        Me.txtLoadFileName.Location = New System.Drawing.Point(48, 16)
+        Me.txtLoadFileName.Name = "txtLoadFileName"
+        Me.txtLoadFileName.ReadOnly = True
+        Me.txtLoadFileName.Size = New System.Drawing.Size(400, 20)
+        Me.txtLoadFileName.TabIndex = 4
+        Me.txtLoadFileName.Text = ""
         '
         'cmdBrowse
         '
@@ -925,9 +925,9 @@ Partial Public Class Form1
         '
         'GroupBox11
         '
-        Me.GroupBox11.Controls.Add(Me.Button3)
-        Me.GroupBox11.Controls.Add(Me.Button1)
-        Me.GroupBox11.Controls.Add(Me.Button2)
+        Me.GroupBox11.Controls.Add(Me.cmdPasteFromClipboard)
+        Me.GroupBox11.Controls.Add(Me.cmdCopySelectionToClipboard)
+        Me.GroupBox11.Controls.Add(Me.cmdCopyToClipboard)
         Me.GroupBox11.ForeColor = System.Drawing.SystemColors.ActiveCaption
         Me.GroupBox11.Location = New System.Drawing.Point(696, 144)
         Me.GroupBox11.Name = "GroupBox11"
@@ -936,32 +936,32 @@ Partial Public Class Form1
         Me.GroupBox11.TabStop = False
         Me.GroupBox11.Text = "Clipboard/HBITMAP/PictureBox"
         '
-        'Button3
+        'cmdPasteFromClipboard
         '
-        Me.Button3.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Button3.Location = New System.Drawing.Point(144, 16)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(128, 24)
-        Me.Button3.TabIndex = 5
-        Me.Button3.Text = "Paste From Clipboard"
+        Me.cmdPasteFromClipboard.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.cmdPasteFromClipboard.Location = New System.Drawing.Point(144, 16)
+        Me.cmdPasteFromClipboard.Name = "cmdPasteFromClipboard"
+        Me.cmdPasteFromClipboard.Size = New System.Drawing.Size(128, 24)
+        Me.cmdPasteFromClipboard.TabIndex = 5
+        Me.cmdPasteFromClipboard.Text = "Paste From Clipboard"
         '
-        'Button1
+        'cmdCopySelectionToClipboard
         '
-        Me.Button1.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Button1.Location = New System.Drawing.Point(8, 40)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(264, 24)
-        Me.Button1.TabIndex = 4
-        Me.Button1.Text = "Copy Selection To Clipboard"
+        Me.cmdCopySelectionToClipboard.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.cmdCopySelectionToClipboard.Location = New System.Drawing.Point(8, 40)
+        Me.cmdCopySelectionToClipboard.Name = "cmdCopySelectionToClipboard"
+        Me.cmdCopySelectionToClipboard.Size = New System.Drawing.Size(264, 24)
+        Me.cmdCopySelectionToClipboard.TabIndex = 4
+        Me.cmdCopySelectionToClipboard.Text = "Copy Selection To Clipboard"
         '
-        'Button2
+        'cmdCopyToClipboard
         '
-        Me.Button2.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Button2.Location = New System.Drawing.Point(8, 16)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(136, 24)
-        Me.Button2.TabIndex = 3
-        Me.Button2.Text = "Copy To Clipboard"
+        Me.cmdCopyToClipboard.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.cmdCopyToClipboard.Location = New System.Drawing.Point(8, 16)
+        Me.cmdCopyToClipboard.Name = "cmdCopyToClipboard"
+        Me.cmdCopyToClipboard.Size = New System.Drawing.Size(136, 24)
+        Me.cmdCopyToClipboard.TabIndex = 3
+        Me.cmdCopyToClipboard.Text = "Copy To Clipboard"
         '
         'GroupBox12
         '
@@ -1306,7 +1306,7 @@ Partial Public Class Form1
         '
         Me.GroupBox20.Controls.Add(Me.Label38)
         Me.GroupBox20.Controls.Add(Me.Label34)
-        Me.GroupBox20.Controls.Add(Me.txtALpha)
+        Me.GroupBox20.Controls.Add(Me.txtAlpha)
         Me.GroupBox20.Controls.Add(Me.Label33)
         Me.GroupBox20.Controls.Add(Me.Label37)
         Me.GroupBox20.Controls.Add(Me.txtDrawImageHeight)
@@ -1350,14 +1350,14 @@ Partial Public Class Form1
         Me.Label34.TabIndex = 47
         Me.Label34.Text = "(0-100)"
         '
-        'txtALpha
+        'txtAlpha
         '
-        Me.txtALpha.Location = New System.Drawing.Point(120, 64)
-        Me.txtALpha.Name = "txtALpha"
-        Me.txtALpha.Size = New System.Drawing.Size(32, 20)
-        Me.txtALpha.TabIndex = 46
-        Me.txtALpha.Text = "50"
-        Me.txtALpha.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.txtAlpha.Location = New System.Drawing.Point(120, 64)
+        Me.txtAlpha.Name = "txtAlpha"
+        Me.txtAlpha.Size = New System.Drawing.Size(32, 20)
+        Me.txtAlpha.TabIndex = 46
+        Me.txtAlpha.Text = "50"
+        Me.txtAlpha.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'Label33
         '

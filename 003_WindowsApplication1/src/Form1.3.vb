@@ -17,36 +17,36 @@ Partial Public Class Form1
         End If
     End Sub
     ''' <summary>
-    ''' Derives the save path in Text2 from the loaded path in Text1 and the chosen format. With
-    ''' "C:\pics\cat.jpg" and "JPG" the extensions match, so it gives "C:\pics\cat_copy.jpg" and a
-    ''' save does not overwrite the source. With "PNG" it gives "C:\pics\cat.png". Text shorter than
-    ''' 2 characters leaves Text2 unchanged.
+    ''' Derives the save path in txtOutFileName from the loaded path in txtLoadFileName and the
+    ''' chosen format. With "C:\pics\cat.jpg" and "JPG" the extensions match, so it gives
+    ''' "C:\pics\cat_copy.jpg" and a save does not overwrite the source. With "PNG" it gives
+    ''' "C:\pics\cat.png". Text shorter than 2 characters leaves txtOutFileName unchanged.
     ''' </summary>
     Sub SetOutFileName()
         Dim LoadFileName As String
         Dim OutFileName As String
         Dim LimitPos As Integer
-        Dim Lengh As Integer
+        Dim Length As Integer
         Dim ExtName As String
 
-        LoadFileName = Text1.Text
-        Lengh = LoadFileName.Length
-        If Lengh < 2 Then
+        LoadFileName = txtLoadFileName.Text
+        Length = LoadFileName.Length
+        If Length < 2 Then
             Exit Sub
         End If
         LimitPos = LoadFileName.LastIndexOf(".")
         ' A file name with no extension, even in a folder whose name has a dot, is taken whole.
         If LimitPos <= LoadFileName.LastIndexOfAny("\/".ToCharArray()) Then
-            LimitPos = Lengh
+            LimitPos = Length
         End If
         OutFileName = LoadFileName.Substring(0, LimitPos)
-        ExtName = LoadFileName.Substring(Math.Min(LimitPos + 1, Lengh))
+        ExtName = LoadFileName.Substring(Math.Min(LimitPos + 1, Length))
         ' The comparison ignores case on both sides, so "cat.JPG" and the "JPG" item count as the
         ' same extension.
         If ExtName.ToLower() = cboFormat.Text.ToLower() Then
-            Text2.Text = OutFileName + "_copy." + cboFormat.Text.ToLower()
+            txtOutFileName.Text = OutFileName + "_copy." + cboFormat.Text.ToLower()
         Else
-            Text2.Text = OutFileName + "." + cboFormat.Text.ToLower()
+            txtOutFileName.Text = OutFileName + "." + cboFormat.Text.ToLower()
         End If
     End Sub
 
@@ -145,18 +145,18 @@ Partial Public Class Form1
         cboDrawStyle.Items.Add("Shadow Text")
         cboDrawStyle.Items.Add("WaterMark Text")
         cboDrawStyle.SelectedIndex = 1
-        Text1.Text = Application.StartupPath() + "\cat.jpg"
+        txtLoadFileName.Text = Application.StartupPath() + "\cat.jpg"
         txtDrawImage.Text = Application.StartupPath() + "\logo.bmp"
         ' The image must be loaded before the size and resolution getters below are read.
-        PictureViewerPro1.LoadImage(Text1.Text)
+        PictureViewerPro1.LoadImage(txtLoadFileName.Text)
         txtWidth.Text = PictureViewerPro1.GetWidth()
         txtHeight.Text = PictureViewerPro1.GetHeight()
         txtCurWidth.Text = PictureViewerPro1.GetCurrentImageWidth()
         txtCurHeight.Text = PictureViewerPro1.GetCurrentImageHeight()
         txtHResolution.Text = PictureViewerPro1.GetHResolution()
         txtVResolution.Text = PictureViewerPro1.GetVResolution()
-        ' This needs Text1 and the cboFormat selection set first, because both feed the derived
-        ' name.
+        ' This needs txtLoadFileName and the cboFormat selection set first, because both feed the
+        ' derived name.
         SetOutFileName()
         ' Setting Checked raises chkMovementMode_CheckedChanged. That handler puts the control
         ' into movement mode and clears the selection checkbox.
@@ -173,11 +173,11 @@ Partial Public Class Form1
             If (Len(OpenFileDialog1.FileName()) = 0) Then
                 Exit Sub
             End If
-            Text1.Text = OpenFileDialog1.FileName()
-            ' The output name is refreshed from the new path before loading, so Text2 always
-            ' follows Text1.
+            txtLoadFileName.Text = OpenFileDialog1.FileName()
+            ' The output name is refreshed from the new path before loading, so txtOutFileName
+            ' always follows txtLoadFileName.
             SetOutFileName()
-            PictureViewerPro1.LoadImage(Text1.Text)
+            PictureViewerPro1.LoadImage(txtLoadFileName.Text)
             txtWidth.Text = PictureViewerPro1.GetWidth()
             txtHeight.Text = PictureViewerPro1.GetHeight()
             txtCurWidth.Text = PictureViewerPro1.GetCurrentImageWidth()
@@ -260,15 +260,15 @@ Partial Public Class Form1
         CheckUndo()
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub cmdCopyToClipboard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCopyToClipboard.Click
         PictureViewerPro1.CopyToClipboard()
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub cmdCopySelectionToClipboard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCopySelectionToClipboard.Click
         PictureViewerPro1.CopySelectionToClipboard()
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub cmdPasteFromClipboard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPasteFromClipboard.Click
         PictureViewerPro1.PasteFromClipboard()
     End Sub
 
@@ -291,8 +291,8 @@ Partial Public Class Form1
 
         ' Only the part before the last dot is passed to the SaveAs methods. For example,
         ' "C:\pics\cat_copy.jpg" becomes "C:\pics\cat_copy".
-        LimitPos = Text2.Text.LastIndexOf(".")
-        OutFileName = Text2.Text.Substring(0, LimitPos)
+        LimitPos = txtOutFileName.Text.LastIndexOf(".")
+        OutFileName = txtOutFileName.Text.Substring(0, LimitPos)
         saveformat = cboFormat.Text
         ' The comparison is case-sensitive. These labels must match the cboFormat item texts added
         ' in Form1_Load exactly, or that format saves nothing.
@@ -315,26 +315,26 @@ Partial Public Class Form1
             Case "TIFF"
                 ' Each option is checked in turn, so if several were checked the last one would
                 ' win. If none is checked, TiffCompression keeps whatever value it already had.
-                If (Option1.Checked = True) Then
+                If (optLZW.Checked = True) Then
                     PictureViewerPro1.TiffCompression = TiffCompression.CompressionLZW
                 End If
-                If (Option2.Checked = True) Then
+                If (optCCITT3.Checked = True) Then
                     PictureViewerPro1.TiffCompression = TiffCompression.CompressionCCITT3
                 End If
-                If (Option3.Checked = True) Then
+                If (optCCITT4.Checked = True) Then
                     PictureViewerPro1.TiffCompression = TiffCompression.CompressionCCITT4
                 End If
-                If (Option4.Checked = True) Then
+                If (optRLE.Checked = True) Then
                     PictureViewerPro1.TiffCompression = TiffCompression.CompressionRle
                 End If
-                If (Option5.Checked = True) Then
+                If (optUncompressed.Checked = True) Then
                     PictureViewerPro1.TiffCompression = TiffCompression.CompressionNone
                 End If
                 PictureViewerPro1.SaveAsTif(OutFileName)
             Case "WMF"
                 PictureViewerPro1.SaveAsWmf(OutFileName)
         End Select
-        MsgBox("Save " + Text2.Text + " is completed!")
+        MsgBox("Save " + txtOutFileName.Text + " is completed!")
     End Sub
 
     Private Sub cboAlign_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboAlign.SelectedIndexChanged
@@ -391,10 +391,10 @@ Partial Public Class Form1
     End Sub
 
     Private Sub cmdDrawTransparencyImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDrawTransparencyImage.Click
-        If Not (IsNumeric(txtDrawImagePosX.Text) And IsNumeric(txtDrawImagePosY.Text) And IsNumeric(txtDrawImageWidth.Text) And IsNumeric(txtDrawImageHeight.Text) And IsNumeric(txtALpha.Text)) Then
+        If Not (IsNumeric(txtDrawImagePosX.Text) And IsNumeric(txtDrawImagePosY.Text) And IsNumeric(txtDrawImageWidth.Text) And IsNumeric(txtDrawImageHeight.Text) And IsNumeric(txtAlpha.Text)) Then
             Exit Sub
         End If
-        PictureViewerPro1.DrawTransparencyImage(txtDrawImage.Text, txtDrawImagePosX.Text, txtDrawImagePosY.Text, txtDrawImageWidth.Text, txtDrawImageHeight.Text, RGB(255, 0, 0), txtALpha.Text)
+        PictureViewerPro1.DrawTransparencyImage(txtDrawImage.Text, txtDrawImagePosX.Text, txtDrawImagePosY.Text, txtDrawImageWidth.Text, txtDrawImageHeight.Text, RGB(255, 0, 0), txtAlpha.Text)
         CheckUndo()
     End Sub
 
@@ -445,9 +445,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub cmdOriginal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOriginal.Click
-        ' The image is reloaded from the Text1 path, which replaces all edits made since the last
-        ' load.
-        PictureViewerPro1.LoadImage(Text1.Text)
+        ' The image is reloaded from the txtLoadFileName path, which replaces all edits made since
+        ' the last load.
+        PictureViewerPro1.LoadImage(txtLoadFileName.Text)
         txtWidth.Text = PictureViewerPro1.GetWidth()
         txtHeight.Text = PictureViewerPro1.GetHeight()
         txtCurWidth.Text = PictureViewerPro1.GetCurrentImageWidth()

@@ -45,9 +45,9 @@ Partial Public Class Form1
     Friend WithEvents txtR As System.Windows.Forms.TextBox
     Friend WithEvents txtPixelColor As System.Windows.Forms.TextBox
     Friend WithEvents txtB As System.Windows.Forms.TextBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
-    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents cmdCopySelectionToClipboard As System.Windows.Forms.Button
+    Friend WithEvents cmdCopyToClipboard As System.Windows.Forms.Button
+    Friend WithEvents cmdPasteFromClipboard As System.Windows.Forms.Button
     Friend WithEvents cmdUndo As System.Windows.Forms.Button
     ''' <summary>
     ''' The dialogs follow the same WithEvents rule, so any handler bound to them with Handles moves
@@ -89,15 +89,15 @@ Partial Public Class Form1
     Friend WithEvents txtJPGQuality As System.Windows.Forms.TextBox
     Friend WithEvents cboFormat As System.Windows.Forms.ComboBox
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
-    Friend WithEvents Option5 As System.Windows.Forms.RadioButton
-    Friend WithEvents Option4 As System.Windows.Forms.RadioButton
-    Friend WithEvents Option3 As System.Windows.Forms.RadioButton
-    Friend WithEvents Option2 As System.Windows.Forms.RadioButton
-    Friend WithEvents Option1 As System.Windows.Forms.RadioButton
+    Friend WithEvents optUncompressed As System.Windows.Forms.RadioButton
+    Friend WithEvents optRLE As System.Windows.Forms.RadioButton
+    Friend WithEvents optCCITT4 As System.Windows.Forms.RadioButton
+    Friend WithEvents optCCITT3 As System.Windows.Forms.RadioButton
+    Friend WithEvents optLZW As System.Windows.Forms.RadioButton
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents Text2 As System.Windows.Forms.TextBox
-    Friend WithEvents Text1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtOutFileName As System.Windows.Forms.TextBox
+    Friend WithEvents txtLoadFileName As System.Windows.Forms.TextBox
     Friend WithEvents cmdBrowse As System.Windows.Forms.Button
     Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
     Friend WithEvents cmdFitToWindow As System.Windows.Forms.Button
@@ -135,7 +135,7 @@ Partial Public Class Form1
     Friend WithEvents cmdForeColor As System.Windows.Forms.Button
     Friend WithEvents Label38 As System.Windows.Forms.Label
     Friend WithEvents Label34 As System.Windows.Forms.Label
-    Friend WithEvents txtALpha As System.Windows.Forms.TextBox
+    Friend WithEvents txtAlpha As System.Windows.Forms.TextBox
     Friend WithEvents Label33 As System.Windows.Forms.Label
     Friend WithEvents Label37 As System.Windows.Forms.Label
     Friend WithEvents txtDrawImageHeight As System.Windows.Forms.TextBox

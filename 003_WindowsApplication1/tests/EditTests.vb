@@ -122,12 +122,12 @@ Public Class EditTests
         End Using
         AnswerDialog(DialogResult.OK, Sub(dialog) ChooseFile(dialog, other))
         Form.cmdBrowse.PerformClick()
-        Assert.Equal(other, Form.Text1.Text)
-        Assert.Equal(Path.Combine(Path.GetTempPath(), "browsed.bmp"), Form.Text2.Text)
+        Assert.Equal(other, Form.txtLoadFileName.Text)
+        Assert.Equal(Path.Combine(Path.GetTempPath(), "browsed.bmp"), Form.txtOutFileName.Text)
         Assert.Equal("50", Form.txtWidth.Text)
         Assert.Equal("40", Form.txtCurHeight.Text)
         AnswerDialog(DialogResult.Cancel)
         Form.cmdBrowse.PerformClick()
-        Assert.Equal(other, Form.Text1.Text)
+        Assert.Equal(other, Form.txtLoadFileName.Text)
     End Sub
 End Class

@@ -5,13 +5,13 @@ Public Class SaveTests
 
     ''' <summary>
     ''' Picks the format, presses SAVE, answers the message that follows, and gives the path in
-    ''' Text2, where the file should be.
+    ''' txtOutFileName, where the file should be.
     ''' </summary>
     Private Function Save(ByVal format As String) As String
         Form.cboFormat.SelectedItem = format
         AnswerDialog(DialogResult.OK)
         Form.cmdSave.PerformClick()
-        Return Form.Text2.Text.Replace("\", "/")
+        Return Form.txtOutFileName.Text.Replace("\", "/")
     End Function
 
     Private Shared Function Head(ByVal file As String, ByVal count As Integer) As Byte()
@@ -35,14 +35,14 @@ Public Class SaveTests
 
     <Fact>
     Public Sub OutputNameCopiesTheLoadedFormatAndKeepsShortNames()
-        Dim folder As String = Form.Text1.Text.Substring(0, Form.Text1.Text.LastIndexOf("\"))
+        Dim folder As String = Form.txtLoadFileName.Text.Substring(0, Form.txtLoadFileName.Text.LastIndexOf("\"))
         Form.cboFormat.SelectedItem = "JPG"
-        Assert.Equal(folder & "\cat_copy.jpg", Form.Text2.Text)
+        Assert.Equal(folder & "\cat_copy.jpg", Form.txtOutFileName.Text)
         Form.cboFormat.SelectedItem = "PNG"
-        Assert.Equal(folder & "\cat.png", Form.Text2.Text)
-        Form.Text1.Text = "x"
+        Assert.Equal(folder & "\cat.png", Form.txtOutFileName.Text)
+        Form.txtLoadFileName.Text = "x"
         Form.cboFormat.SelectedItem = "GIF"
-        Assert.Equal(folder & "\cat.png", Form.Text2.Text)
+        Assert.Equal(folder & "\cat.png", Form.txtOutFileName.Text)
     End Sub
 
     <Fact>
@@ -58,7 +58,7 @@ Public Class SaveTests
 
     <Fact>
     Public Sub EachTiffOptionGivesTheCompressionItsLabelNames()
-        Dim options As RadioButton() = {Form.Option1, Form.Option2, Form.Option3, Form.Option4, Form.Option5}
+        Dim options As RadioButton() = {Form.optLZW, Form.optCCITT3, Form.optCCITT4, Form.optRLE, Form.optUncompressed}
         Dim expected As Compression() = {Compression.LZW, Compression.CCITTFAX3, Compression.CCITTFAX4, Compression.PACKBITS, Compression.NONE}
         For i As Integer = 0 To 4
             options(i).Checked = True
@@ -72,7 +72,7 @@ Public Class SaveTests
 
     <Fact>
     Public Sub SavingToAMissingFolderWritesNothingAndDoesNotThrow()
-        Form.Text1.Text = "/no/such/folder/cat.jpg"
+        Form.txtLoadFileName.Text = "/no/such/folder/cat.jpg"
         For Each format As String In {"EMF", "GIF", "JPG", "PNG", "TIFF", "WMF", "BMP"}
             Assert.False(IO.File.Exists(Save(format)))
         Next

@@ -13,7 +13,7 @@ Public Class StartTests
         End Using
         Assert.Equal(FontFamily.Families.Length, Form.cboFont.Items.Count)
         Assert.Equal(0, Form.cboFont.SelectedIndex)
-        Assert.Equal(Path.Combine(Application.StartupPath, "cat.bmp"), Form.Text2.Text.Replace("\", "/"))
+        Assert.Equal(Path.Combine(Application.StartupPath, "cat.bmp"), Form.txtOutFileName.Text.Replace("\", "/"))
         Assert.True(Form.chkMovementMode.Checked)
         Assert.False(Form.chkSelectionMode.Checked)
         Assert.False(Form.cmdUndo.Enabled)
