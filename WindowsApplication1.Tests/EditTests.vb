@@ -120,6 +120,9 @@ Public Class EditTests
         Using picture As New Bitmap(50, 40)
             picture.Save(other, Imaging.ImageFormat.Png)
         End Using
+        ' Mono's dialog opens in the folder it used last; if that folder is gone, it stops on a
+        ' message box.
+        Form.OpenFileDialog1.InitialDirectory = Path.GetTempPath()
         AnswerDialog(DialogResult.OK, Sub(dialog) ChooseFile(dialog, other))
         Form.cmdBrowse.PerformClick()
         Assert.Equal(other, Form.txtLoadFileName.Text)
